@@ -98,11 +98,6 @@ Public Class SynoNo
             ' XML.
             doc.LoadXml(TOCRee)
 
-            OptionParams.Add("ToDate", Print_TransactionDate)
-            OptionParams.Add("ToNumber", Print_TransactionNumber)
-            OptionParams.Add("ToStore", Print_ToStoreCode)
-            OptionParams.Add("FromStore", Print_StoreCode)
-            OptionParams.Add("ToSeries", Print_TransactionSeries)
             'Deatil: 1 Str ; 0 non str
             TOCRDetail = ToPrintHelper.GetTransferOutCopyDetail4Print(TargetDBConnection, OptionParams, 0, Precision, CellName)
             If TOCRDetail Is Nothing Or TOCRDetail = "No Record Found" Or TOCRDetail = "" Then
