@@ -30,7 +30,12 @@ Public Class TransferOutPrintTests
         viewer.Report = CType(format.CreatePrint(), XtraReport)
         Dim html As New StringWriter()
         viewer.RenderControl(New HtmlTextWriter(html))
-        Return Regex.Matches(html.ToString(), "<div class=""(\w+Band)"">((?:<div>.*?</div>)*)</div>").Cast(Of Match)() _
+        Return PrintedBands(html.ToString())
+    End Function
+
+    ''' <summary>The bands that the report viewer rendered: each band's kind and its control texts in order.</summary>
+    Friend Shared Function PrintedBands(ByVal html As String) As List(Of KeyValuePair(Of String, String()))
+        Return Regex.Matches(html, "<div class=""(\w+Band)"">((?:<div>.*?</div>)*)</div>").Cast(Of Match)() _
             .Select(Function(band) New KeyValuePair(Of String, String())(band.Groups(1).Value, _
                 Regex.Matches(band.Groups(2).Value, "<div>(.*?)</div>").Cast(Of Match)().Select(Function(text) text.Groups(1).Value).ToArray())) _
             .ToList()

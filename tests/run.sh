@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
-# The test command: prepares the machine and the database, with the tests' own transfers, then builds and runs
-# the tests.
+# The test command: prepares the machine and the database, with the tests' own transfers, starts the site for
+# the run (scripts/start.sh), builds and runs the tests, then stops the site.
 set -euo pipefail
 cd "$(dirname "$0")/.."
-bash scripts/prepare.sh tests/data.sql
+trap 'bash scripts/stop.sh' EXIT
+bash scripts/start.sh tests/data.sql
 dotnet test tests/FennorenTOTransaction.Tests.vbproj
