@@ -25,12 +25,12 @@ Namespace DevExpress.XtraReports.UI
     End Enum
 
     Public Class StylePriority
-        Public Property UseBorderColor As Boolean = True
-        Public Property UseBorders As Boolean = True
-        Public Property UseBorderWidth As Boolean = True
-        Public Property UseFont As Boolean = True
-        Public Property UsePadding As Boolean = True
-        Public Property UseTextAlignment As Boolean = True
+        Public Property UseBorderColor As Boolean
+        Public Property UseBorders As Boolean
+        Public Property UseBorderWidth As Boolean
+        Public Property UseFont As Boolean
+        Public Property UsePadding As Boolean
+        Public Property UseTextAlignment As Boolean
     End Class
 
     Public Class XRSummary
