@@ -11,6 +11,16 @@ if [ ${#missing[@]} -gt 0 ]; then
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y "${missing[@]}"
 fi
-pg_ctlcluster 15 main status >/dev/null 2>&1 || pg_ctlcluster 15 main start
+if ! pg_isready -q; then
+    # A machine restored from a snapshot may keep the lock files of a server that no longer runs: drop them when no
+    # server runs, so that the start neither skips nor refuses.
+    if ! pgrep -u postgres -x postgres >/dev/null; then
+        rm -f /var/lib/postgresql/15/main/postmaster.pid /var/run/postgresql/15-main.pid \
+            /var/run/postgresql/.s.PGSQL.5432.lock
+    fi
+    pg_ctlcluster 15 main start || true
+    for attempt in $(seq 30); do pg_isready -q && break; sleep 1; done
+    pg_isready
+fi
 bash db/load.sh "$@"
 dotnet build src/FennorenTOTransaction.vbproj
