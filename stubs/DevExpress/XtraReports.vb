@@ -69,13 +69,6 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property Controls As New List(Of XRControl)
         Public ReadOnly Property DataBindings As New XRBindingCollection
 
-        ''' <summary>The controls printed inside this one, in layout order.</summary>
-        Friend Overridable ReadOnly Property PrintedControls As IEnumerable(Of XRControl)
-            Get
-                Return Controls
-            End Get
-        End Property
-
         Friend Sub RaiseBeforePrint()
             RaiseEvent BeforePrint(Me, New PrintEventArgs())
         End Sub
@@ -97,26 +90,16 @@ Namespace DevExpress.XtraReports.UI
         Inherits XRLabel
     End Class
 
+    ''' <summary>A table row: its cells are its controls.</summary>
     Public Class XRTableRow
         Inherits XRControl
-        Public ReadOnly Property Cells As New List(Of XRTableCell)
-
-        Friend Overrides ReadOnly Property PrintedControls As IEnumerable(Of XRControl)
-            Get
-                Return Cells
-            End Get
-        End Property
+        Public ReadOnly Property Cells As List(Of XRControl) = Controls
     End Class
 
+    ''' <summary>A table: its rows are its controls.</summary>
     Public Class XRTable
         Inherits XRControl
-        Public ReadOnly Property Rows As New List(Of XRTableRow)
-
-        Friend Overrides ReadOnly Property PrintedControls As IEnumerable(Of XRControl)
-            Get
-                Return Rows
-            End Get
-        End Property
+        Public ReadOnly Property Rows As List(Of XRControl) = Controls
     End Class
 
     ''' <summary>Keeps the RTF it is given; the stand-in does not render it.</summary>
@@ -237,8 +220,8 @@ Namespace DevExpress.XtraReports.UI
                 End If
             Next
             control.RaiseBeforePrint()
-            If control.PrintedControls.Any() Then
-                For Each child As XRControl In control.PrintedControls
+            If control.Controls.Any() Then
+                For Each child As XRControl In control.Controls
                     PrintControl(child, row, table, texts)
                 Next
             Else
