@@ -12,19 +12,15 @@ if [ ${#missing[@]} -gt 0 ]; then
     DEBIAN_FRONTEND=noninteractive apt-get install -y "${missing[@]}"
 fi
 if ! pg_isready -q; then
-    # A server that is starting gets a few seconds. One that still doesn't answer (stopped, or without its socket) is
-    # killed, and the lock files and socket that a killed server or a machine restored from a snapshot leaves behind
-    # are dropped, so that the start neither skips nor refuses.
-    for attempt in $(seq 5); do pgrep -u postgres -x postgres >/dev/null && ! pg_isready -q -t 1 || break; sleep 1; done
-    if ! pg_isready -q; then
-        pkill -KILL -u postgres -x postgres || true
-        for attempt in $(seq 10); do pgrep -u postgres -x postgres >/dev/null || break; sleep 1; done
-        rm -f /var/lib/postgresql/15/main/postmaster.pid /var/run/postgresql/15-main.pid \
-            /var/run/postgresql/.s.PGSQL.5432 /var/run/postgresql/.s.PGSQL.5432.lock
-        pg_ctlcluster 15 main start || true
-        for attempt in $(seq 30); do pg_isready -q && break; sleep 1; done
-        pg_isready
-    fi
+    # A server that doesn't answer (stopped, or without its socket) is killed, and the lock files and socket that it,
+    # or a machine restored from a snapshot, left behind are dropped, so that the start neither skips nor refuses.
+    pkill -KILL -u postgres -x postgres || true
+    for attempt in $(seq 10); do pgrep -u postgres -x postgres >/dev/null || break; sleep 1; done
+    rm -f /var/lib/postgresql/15/main/postmaster.pid /var/run/postgresql/15-main.pid \
+        /var/run/postgresql/.s.PGSQL.5432 /var/run/postgresql/.s.PGSQL.5432.lock
+    pg_ctlcluster 15 main start || true
+    for attempt in $(seq 30); do pg_isready -q && break; sleep 1; done
+    pg_isready
 fi
 bash db/load.sh "$@"
 dotnet build src/FennorenTOTransaction.vbproj

@@ -7,7 +7,6 @@ cd "$(dirname "$0")/.."
 bash scripts/prepare.sh "$@"
 bash scripts/stop.sh
 nohup fastcgi-mono-server4 /applications=/:"$PWD/src" /socket=tcp:127.0.0.1:9000 >/tmp/fennoren-fastcgi.log 2>&1 &
-echo $! >/tmp/fennoren-fastcgi.pid
 nginx -p "$PWD" -c scripts/nginx.conf
 for attempt in $(seq 60); do
     if curl -sf -o /dev/null http://127.0.0.1:8080/Test.aspx; then
