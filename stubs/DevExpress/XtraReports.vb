@@ -11,7 +11,7 @@ Namespace DevExpress.XtraReports.UI
 
     Public Enum SummaryRunning
         None
-        Page
+        Report
     End Enum
 
     Public Enum PageBreak
