@@ -13,7 +13,7 @@ Public Partial Class XtraBellalor
             cellAmount.Text = Format(Val(CellQty.Text) * Val(cellMRP.Text), "FIXED")
             ' Added before zero values are blanked below, so the footer total still counts every
             ' line.
-            Amount = Amount + Val(cellAmount.Text)
+            Amount = Amount + CDbl(cellAmount.Text)
             If cellAmount.Text = 0 Then
                 cellAmount.Text = ""
             End If

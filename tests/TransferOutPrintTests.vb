@@ -1,5 +1,7 @@
+Imports System.Globalization
 Imports System.IO
 Imports System.Text.RegularExpressions
+Imports System.Threading
 Imports System.Web
 Imports System.Web.UI
 Imports DevExpress.XtraReports.UI
@@ -64,6 +66,20 @@ Public Class TransferOutPrintTests
         Next
         Assert.Equal({"Total", "10.00", "128.75"}, bands(9).Value)
         Assert.Contains("Thank you for your business", bands(10).Value)
+    End Sub
+
+    <Fact>
+    Public Sub TotalsTheLinesUnderACommaDecimalCulture()
+        Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        Try
+            Dim bands = Print(5, 1)
+
+            Assert.Equal("37,50", bands(3).Value.Last())
+            Assert.Equal({"Total", "10,00", "128,75"}, bands(9).Value)
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Theory>
