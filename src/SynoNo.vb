@@ -355,6 +355,8 @@ Public Class SynoNo
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If TargetDBConnection IsNot Nothing Then TargetDBConnection.Close()
         End Try
     End Function
 

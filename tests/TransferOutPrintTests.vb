@@ -82,6 +82,15 @@ Public Class TransferOutPrintTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PrintsAgainAfterMorePrintsThanTheDatabaseTakesConnections()
+        ' PostgreSQL takes 100 connections at once by default.
+        For i As Integer = 1 To 100
+            Print(5, 1)
+        Next
+        Assert.Equal({"Total", "10.00", "128.75"}, Print(5, 1)(9).Value)
+    End Sub
+
     <Theory>
     <InlineData(999, 1, "Invalid Header: No Record Found")>
     <InlineData(6, 1, "Invalid Detail: No Record Found")>
