@@ -7,6 +7,10 @@ Public Partial Class XtraBellalor
         MyBase.New()
         InitializeComponent()
     End Sub
+    Private Sub XtraBellalor_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        ' Each generated document sums its own lines.
+        Amount = 0.0
+    End Sub
     Private Sub cellAmount_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellAmount.BeforePrint
         Try
             ' "FIXED" gives two decimals, so qty 3 at 12.5 prints 37.50.

@@ -176,8 +176,9 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property Bands As New List(Of Band)
         Public ReadOnly Property Parameters As New ParameterCollection
 
-        ''' <summary>The print pass: every band in print order, the detail band once per data row.</summary>
+        ''' <summary>The print pass: the report's BeforePrint, then every band in print order, the detail band once per data row.</summary>
         Friend Function CreateDocument() As List(Of PrintedBand)
+            RaiseBeforePrint()
             Dim table As DataTable = SourceTable()
             Dim printed As New List(Of PrintedBand)
             For Each kind As Type In PrintOrder
