@@ -106,6 +106,7 @@ Public Class SynoNo
             'Getting store details
 
             Dim doc12 As XmlDocument
+            fstorename = Print_StoreCode
             Dim strXMl As String = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
             ' The reply must contain the tag exactly as "<StoreDetails>"; anything else, including
             ' that tag written with attributes, is treated as a failed lookup.
@@ -143,6 +144,7 @@ Public Class SynoNo
             Dim FromStoreDlNumber As String = StoreDetailstNode.Attributes("DLNumber").Value
 
             'Getting store details 
+            fstorename = Print_ToStoreCode
             strXMl = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_ToStoreCode)
             If strXMl.Contains("<StoreDetails>") Then
                 doc12 = New XmlDocument()

@@ -94,7 +94,7 @@ Public Class TransferOutPrintTests
     <Theory>
     <InlineData(999, 1, "Invalid Header: No Record Found")>
     <InlineData(6, 1, "Invalid Detail: No Record Found")>
-    <InlineData(8, 99, " - ssp_GetStoreDetails4PrintOut")>
+    <InlineData(8, 99, "99 - ssp_GetStoreDetails4PrintOut")>
     Public Sub RefusesATransferItCannotPrint(ByVal number As Integer, ByVal toStore As Integer, ByVal message As String)
         Assert.Equal(message, Assert.Throws(Of ApplicationException)(Sub() Print(number, toStore)).Message)
     End Sub
