@@ -13,8 +13,8 @@ Public Class Test
     Private AllowUserToExport As Integer = 0
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' Any exception is swallowed, so a failure leaves the viewer with whichever report was
-        ' last assigned, or none.
+        ' A failure leaves the viewer with whichever report was last assigned, or none, and its
+        ' message shows in lblResult.
         Try
 
 
@@ -72,6 +72,7 @@ Public Class Test
 
             End With
         Catch ex As Exception
+            lblResult.InnerText = ex.Message
         End Try
 
 
