@@ -91,6 +91,15 @@ Public Class TransferOutPrintTests
         Assert.Equal({"Total", "10.00", "128.75"}, Print(5, 1)(9).Value)
     End Sub
 
+    <Fact>
+    Public Sub PrintsFiveLinesWithoutBlankRows()
+        Dim bands = Print(9, 1)
+
+        Assert.Equal(5, bands.Where(Function(band) band.Key = "DetailBand").Count())
+        Assert.Equal({"5", "P1005", "Wool Scarf", "Grey", "Free", "1", "15.25", "15.25"}, bands(7).Value)
+        Assert.Equal({"Total", "5.00", "100.00"}, bands(8).Value)
+    End Sub
+
     <Theory>
     <InlineData(999, 1, "Invalid Header: No Record Found")>
     <InlineData(6, 1, "Invalid Detail: No Record Found")>
