@@ -46,7 +46,6 @@ Public Class SynoNo
         Dim StoreName As String
         Dim fstorename As String
         Dim ToStoreName As String
-        Dim TOCRee As String
         Dim LFDate As String
         Dim Success As Boolean
         Dim TaxPercentage As String = ""
@@ -81,14 +80,14 @@ Public Class SynoNo
 
             'GetTransferOutCopyHeader4Print getting header...
             'this is a function which return a string
-            TOCRee = ToPrintHelper.GetTransferOutCopyHeader4Print(TargetDBConnection, OptionParams, Precision, CellName)
+            TOCRHead = ToPrintHelper.GetTransferOutCopyHeader4Print(TargetDBConnection, OptionParams, Precision, CellName)
 
 
             'transferoutcopyheader string converted into
-            If TOCRee Is Nothing Or TOCRee = "No Record Found" Or TOCRee = "" Then
+            If TOCRHead Is Nothing Or TOCRHead = "No Record Found" Or TOCRHead = "" Then
                 ' The helper reports a missing transfer as the text "No Record Found" instead of
                 ' XML, so that marker has to be rejected before parsing.
-                Throw New System.ApplicationException("Invalid Header: " & TOCRee)
+                Throw New System.ApplicationException("Invalid Header: " & TOCRHead)
             End If
 
 
@@ -96,7 +95,7 @@ Public Class SynoNo
             Dim doc As New XmlDocument
             ' LoadXml throws XmlException when the helper returns text that is not well-formed
             ' XML.
-            doc.LoadXml(TOCRee)
+            doc.LoadXml(TOCRHead)
 
             'Deatil: 1 Str ; 0 non str
             TOCRDetail = ToPrintHelper.GetTransferOutCopyDetail4Print(TargetDBConnection, OptionParams, 0, Precision, CellName)
@@ -105,14 +104,14 @@ Public Class SynoNo
             End If
             'Getting store details
 
-            Dim doc12 As XmlDocument
+            Dim storeDoc As XmlDocument
             fstorename = Print_StoreCode
             Dim strXMl As String = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
             ' The reply must contain the tag exactly as "<StoreDetails>"; anything else, including
             ' that tag written with attributes, is treated as a failed lookup.
             If strXMl.Contains("<StoreDetails>") Then
-                doc12 = New XmlDocument()
-                doc12.LoadXml(strXMl)
+                storeDoc = New XmlDocument()
+                storeDoc.LoadXml(strXMl)
             Else
                 Throw New System.ApplicationException(fstorename & " - " & "ssp_GetStoreDetails4PrintOut")
             End If
@@ -120,7 +119,7 @@ Public Class SynoNo
             ' SelectSingleNode returns Nothing when there is no Store element, and a missing
             ' attribute makes .Value throw, so every attribute read below must be present in the
             ' reply, even if empty.
-            Dim StoreDetailstNode As XmlNode = doc12.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            Dim StoreDetailstNode As XmlNode = storeDoc.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             Dim FromStoreAddress1 As String = StoreDetailstNode.Attributes("Address1").Value
             Dim FromStoreAddress2 As String = StoreDetailstNode.Attributes("Address2").Value
             Dim FromStoreAddress3 As String = StoreDetailstNode.Attributes("Address3").Value
@@ -147,13 +146,13 @@ Public Class SynoNo
             fstorename = Print_ToStoreCode
             strXMl = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_ToStoreCode)
             If strXMl.Contains("<StoreDetails>") Then
-                doc12 = New XmlDocument()
-                doc12.LoadXml(strXMl)
+                storeDoc = New XmlDocument()
+                storeDoc.LoadXml(strXMl)
             Else
                 Throw New System.ApplicationException(fstorename & " - " & "ssp_GetStoreDetails4PrintOut")
             End If
 
-            Dim ToStoreDetailstNode As XmlNode = doc12.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            Dim ToStoreDetailstNode As XmlNode = storeDoc.DocumentElement.SelectSingleNode("//StoreDetails/Store")
 
             Dim ToStoreAddress1 As String = ToStoreDetailstNode.Attributes("Address1").Value
             Dim ToStoreAddress2 As String = ToStoreDetailstNode.Attributes("Address2").Value
@@ -270,15 +269,14 @@ Public Class SynoNo
             'FIRST making that dataset
             Dim dsBill As New DataSet("ProductDetail")
             'seond converting the xml(detail) into dataset
-            Dim verDecs1 As New System.IO.StringReader(TOCRDetail)
-            dsBill.ReadXml(verDecs1)
+            dsBill.ReadXml(New System.IO.StringReader(TOCRDetail))
 
             rpt.DataSource = dsBill
             rpt.DataMember = "ProductDetail"
 
             ' ReadXml names tables after the XML elements, so the detail must contain
             ' TransferOutDetail elements or this lookup yields Nothing and throws.
-            Dim counttOCRDe As Integer = dsBill.Tables("TransferOutDetail").Rows.Count
+            Dim TOCRDetailCount As Integer = dsBill.Tables("TransferOutDetail").Rows.Count
             ' Only the first row of the first table supplies the tax text, and Rows(0) throws when
             ' that table has no rows. The description is read only when the percentage is blank.
             TaxPercentage = dsBill.Tables(0).Rows(0).Item("TaxPercentage").ToString
@@ -288,8 +286,8 @@ Public Class SynoNo
 
             ' Short lists are padded with blank rows, one per existing row, so the count doubles:
             ' 3 lines print as 6 and 4 as 8, while 5 or more are left as read.
-            If counttOCRDe < 5 Then
-                For i = 1 To counttOCRDe
+            If TOCRDetailCount < 5 Then
+                For i = 1 To TOCRDetailCount
                     Dim emptyrow As DataRow
                     emptyrow = dsBill.Tables("TransferOutDetail").NewRow
                     dsBill.Tables("TransferOutDetail").Rows.Add(emptyrow)
