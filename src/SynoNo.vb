@@ -69,7 +69,6 @@ Public Class SynoNo
             ' The printed transfer number is the series text followed by the number, e.g. series
             ' "TO" and number 125 give "TO125".
             Dim transferno As String = Print_TransactionSeries & Print_TransactionNumber
-            Dim fromstore As String = Print_StoreCode
             Dim OptionParams As New Hashtable
             OptionParams.Add("ToDate", Print_TransactionDate)
             OptionParams.Add("ToNumber", Print_TransactionNumber)
@@ -187,84 +186,84 @@ Public Class SynoNo
             Dim Taxnode As XmlNode
 
             'First----------Getting Footer Returns
-            Dim footerMsg As String = Helper.GetOptionValue4ParamKey("TOutFooterMsg", CInt(fromstore), TargetDBConnection, Nothing)
+            Dim footerMsg As String = Helper.GetOptionValue4ParamKey("TOutFooterMsg", Print_StoreCode, TargetDBConnection, Nothing)
  
             Dim rpt = New XtraBellalor
             ' The cellFrom* labels are filled from the destination store and the cellTo* labels
             ' from the source store; keep this pairing when either side's data changes.
-            CType(rpt.cellFromStore, DevExpress.XtraReports.UI.XRLabel).Text = ToStoreName
+            rpt.cellFromStore.Text = ToStoreName
             If ToStoreAddress1 <> "" Then
                 ' Later address lines are appended with +=, so when Address1 is empty they follow
                 ' whatever text the layout gave the label.
-                CType(rpt.cellFromAddress, DevExpress.XtraReports.UI.XRLabel).Text = ToStoreAddress1 & vbCrLf
+                rpt.cellFromAddress.Text = ToStoreAddress1 & vbCrLf
 
             End If
             If ToStoreAddress2 <> "" Then
-                CType(rpt.cellFromAddress, DevExpress.XtraReports.UI.XRLabel).Text += ToStoreAddress2 & vbCrLf
+                rpt.cellFromAddress.Text += ToStoreAddress2 & vbCrLf
             End If
             If ToStoreAddress3 <> "" Then
-                CType(rpt.cellFromAddress, DevExpress.XtraReports.UI.XRLabel).Text += ToStoreAddress3
+                rpt.cellFromAddress.Text += ToStoreAddress3
             End If
 
 
             If ToStoreLLand <> "" Then
                 ' Trim runs before the line break is added, so each entry ends with exactly one
                 ' CRLF.
-                CType(rpt.cellFromPhone, DevExpress.XtraReports.UI.XRLabel).Text = Trim("Phone : " & ToStoreLLand) & _
+                rpt.cellFromPhone.Text = Trim("Phone : " & ToStoreLLand) & _
                     vbCrLf
 
             End If
 
             If ToStoreTinNumber <> "" Then
-                CType(rpt.cellFromPhone, DevExpress.XtraReports.UI.XRLabel).Text += Trim("TIN Number : " & ToStoreTinNumber) & _
+                rpt.cellFromPhone.Text += Trim("TIN Number : " & ToStoreTinNumber) & _
                     vbCrLf
             End If
 
             If ToStoreDlNumber <> "" Then
-                CType(rpt.cellFromPhone, DevExpress.XtraReports.UI.XRLabel).Text += Trim("CIN Number  : " & ToStoreDlNumber)
+                rpt.cellFromPhone.Text += Trim("CIN Number  : " & ToStoreDlNumber)
             End If
 
             Dim tempSB As New StringBuilder
 
 
             'try..filling toStore name & address
-            CType(rpt.cellToStoreName, DevExpress.XtraReports.UI.XRLabel).Text = StoreName
+            rpt.cellToStoreName.Text = StoreName
 
             If FromStoreAddress1 <> "" Then
-                CType(rpt.cellToAddress1, DevExpress.XtraReports.UI.XRLabel).Text = FromStoreAddress1 & vbCrLf
+                rpt.cellToAddress1.Text = FromStoreAddress1 & vbCrLf
             End If
             If FromStoreAddress2 <> "" Then
-                CType(rpt.cellToAddress1, DevExpress.XtraReports.UI.XRLabel).Text += FromStoreAddress2 & vbCrLf
+                rpt.cellToAddress1.Text += FromStoreAddress2 & vbCrLf
                 
             End If
             If FromStoreAddress3 <> "" Then
-                CType(rpt.cellToAddress1, DevExpress.XtraReports.UI.XRLabel).Text += FromStoreAddress3
+                rpt.cellToAddress1.Text += FromStoreAddress3
             End If
 
             If FromStoreLLand <> "" Then
-                CType(rpt.cellToPhone, DevExpress.XtraReports.UI.XRLabel).Text = Trim("Phone : " & FromStoreLLand) & vbCrLf
+                rpt.cellToPhone.Text = Trim("Phone : " & FromStoreLLand) & vbCrLf
             End If
 
             If FromStoreTinNumber <> "" Then
-                CType(rpt.cellToPhone, DevExpress.XtraReports.UI.XRLabel).Text += Trim("TIN Number : " & FromStoreTinNumber) & vbCrLf
+                rpt.cellToPhone.Text += Trim("TIN Number : " & FromStoreTinNumber) & vbCrLf
             End If
             If FromStoreDlNumber <> "" Then
-                CType(rpt.cellToPhone, DevExpress.XtraReports.UI.XRLabel).Text += Trim("CIN Number  : " & FromStoreDlNumber)
+                rpt.cellToPhone.Text += Trim("CIN Number  : " & FromStoreDlNumber)
             End If
 
 
-            CType(rpt.lblSetupName1, DevExpress.XtraReports.UI.XRLabel).Text = ClientName
+            rpt.lblSetupName1.Text = ClientName
             ' Head Indicating cancelled or not....
             If TOCRCopy.Attributes("TransactionValidity").Value = 0 Then
                 ' Type is inserted after two blank lines, so Type "Transfer Out" prints "Stock
                 ' Transfer Out".
-                CType(rpt.CellHead, DevExpress.XtraReports.UI.XRLabel).Text = vbCrLf & vbCrLf & "Stock " & Type & vbCrLf
+                rpt.CellHead.Text = vbCrLf & vbCrLf & "Stock " & Type & vbCrLf
 
             ElseIf TOCRCopy.Attributes("TransactionValidity").Value = 1 Then
-                CType(rpt.CellHead, DevExpress.XtraReports.UI.XRLabel).Text = "Stock Transferout Copy  Cancelled"
+                rpt.CellHead.Text = "Stock Transferout Copy  Cancelled"
             End If
-            CType(rpt.lblTONo, DevExpress.XtraReports.UI.XRLabel).Text = ": " & transferno
-            CType(rpt.lblTODate, DevExpress.XtraReports.UI.XRLabel).Text = " Date : " & TOCRCopy.Attributes("TransferOutDate").Value
+            rpt.lblTONo.Text = ": " & transferno
+            rpt.lblTODate.Text = " Date : " & TOCRCopy.Attributes("TransferOutDate").Value
 
             'FIRST making that dataset
             Dim dsBill As New DataSet("ProductDetail")
@@ -294,51 +293,51 @@ Public Class SynoNo
                 Next
             End If
 
-            CType(rpt.cellSNo, DevExpress.XtraReports.UI.XRLabel).DataBindings.Add("Text", dsBill, "ProductDetail.SNo")
+            rpt.cellSNo.DataBindings.Add("Text", dsBill, "ProductDetail.SNo")
 
-            CType(rpt.CellPName, DevExpress.XtraReports.UI.XRLabel).DataBindings.Add("Text", dsBill, "ProductDetail.ProductName")
+            rpt.CellPName.DataBindings.Add("Text", dsBill, "ProductDetail.ProductName")
 
-            CType(rpt.CellPCode, DevExpress.XtraReports.UI.XRLabel).DataBindings.Add("Text", dsBill, "ProductDetail.ProductCode")
+            rpt.CellPCode.DataBindings.Add("Text", dsBill, "ProductDetail.ProductCode")
 
 
-            CType(rpt.cellColor, DevExpress.XtraReports.UI.XRLabel).DataBindings.Add("Text", dsBill, "ProductDetail.Color")
+            rpt.cellColor.DataBindings.Add("Text", dsBill, "ProductDetail.Color")
 
-            CType(rpt.cellSize, DevExpress.XtraReports.UI.XRLabel).DataBindings.Add("Text", dsBill, "ProductDetail.Size")
+            rpt.cellSize.DataBindings.Add("Text", dsBill, "ProductDetail.Size")
 
-            CType(rpt.CellQty, DevExpress.XtraReports.UI.XRLabel).DataBindings.Add("Text", dsBill, "ProductDetail.Quantity")
+            rpt.CellQty.DataBindings.Add("Text", dsBill, "ProductDetail.Quantity")
 
-            CType(rpt.cellMRP, DevExpress.XtraReports.UI.XRLabel).DataBindings.Add("Text", dsBill, "ProductDetail.ItemCost")
+            rpt.cellMRP.DataBindings.Add("Text", dsBill, "ProductDetail.ItemCost")
             rpt.Parameters("Precision").Value = Precision
 
-            Dim TaxFreeTransferout As Boolean = Helper.GetOptionValue(1, 20, Convert.ToInt32(fromstore), TargetDBConnection, Nothing)
-            CType(rpt.cellTotalQty, DevExpress.XtraReports.UI.XRLabel).DataBindings.Add("Text", dsBill, "ProductDetail.Quantity")
+            Dim TaxFreeTransferout As Boolean = Helper.GetOptionValue(1, 20, Print_StoreCode, TargetDBConnection, Nothing)
+            rpt.cellTotalQty.DataBindings.Add("Text", dsBill, "ProductDetail.Quantity")
 
-            CType(rpt.cellMRP, DevExpress.XtraReports.UI.XRLabel).DataBindings.Add("Text", dsBill, "ProductDetail.ItemCost")
+            rpt.cellMRP.DataBindings.Add("Text", dsBill, "ProductDetail.ItemCost")
 
 
-            CType(rpt.lblUserName, DevExpress.XtraReports.UI.XRLabel).Text = TOCRCopy.Attributes("UserName").Value
-            CType(rpt.lblSetupName, DevExpress.XtraReports.UI.XRLabel).Text = ClientName
-            CType(rpt.lblTrDate, DevExpress.XtraReports.UI.XRLabel).Text = TOCRCopy.Attributes("TransferOutDate").Value
-            CType(rpt.lblStore, DevExpress.XtraReports.UI.XRLabel).Text = ToStoreAbbrevationName
-            CType(rpt.lblStrAddress, DevExpress.XtraReports.UI.XRLabel).Text = Trim(ToStoreAddress1 & _
+            rpt.lblUserName.Text = TOCRCopy.Attributes("UserName").Value
+            rpt.lblSetupName.Text = ClientName
+            rpt.lblTrDate.Text = TOCRCopy.Attributes("TransferOutDate").Value
+            rpt.lblStore.Text = ToStoreAbbrevationName
+            rpt.lblStrAddress.Text = Trim(ToStoreAddress1 & _
                                                   ToStoreAddress2 & ToStoreAddress3)
             If Not ToStoreTinNumber = "" Then
-                CType(rpt.lblDLNo, DevExpress.XtraReports.UI.XRLabel).Text = Trim("TIN Number : " & ToStoreTinNumber)
+                rpt.lblDLNo.Text = Trim("TIN Number : " & ToStoreTinNumber)
 
             End If
 
             ' TotVat is compared as a number; when it is zero the tax label keeps its layout text.
             If Not TOCRCopy.Attributes("TotVat").Value = 0 Then
-                CType(rpt.lblTaxAmt, DevExpress.XtraReports.UI.XRLabel).Text = TaxPercentage
+                rpt.lblTaxAmt.Text = TaxPercentage
 
             End If
 
-            CType(rpt.lblStatus, DevExpress.XtraReports.UI.XRLabel).Text = "Goods received in good condition"
+            rpt.lblStatus.Text = "Goods received in good condition"
             ' Remarks must exist as an attribute even when empty; an empty value clears the label.
             If Not TOCRCopy.Attributes("Remarks").Value = "" Then
-                CType(rpt.lblRemarks, DevExpress.XtraReports.UI.XRLabel).Text = "Remarks :" & TOCRCopy.Attributes("Remarks").Value
+                rpt.lblRemarks.Text = "Remarks :" & TOCRCopy.Attributes("Remarks").Value
             Else
-                CType(rpt.lblRemarks, DevExpress.XtraReports.UI.XRLabel).Text = ""
+                rpt.lblRemarks.Text = ""
             End If
 
             ' MapPath needs HttpContext.Current, so this works only inside a web request; when
@@ -349,8 +348,8 @@ Public Class SynoNo
             If System.IO.File.Exists(System.Web.HttpContext.Current.Request.MapPath("/shopaid/transferoutpages/transferouts/Address.rtf")) Then
                 rpt.lblHOAddress.LoadFile(System.Web.HttpContext.Current.Request.MapPath("/shopaid/transferoutpages/transferouts/Address.rtf"))
             End If
-            CType(rpt.lblGreetings, DevExpress.XtraReports.UI.XRLabel).Text = footerMsg
-            CType(rpt, DevExpress.XtraReports.UI.XRControl).Visible = True
+            rpt.lblGreetings.Text = footerMsg
+            rpt.Visible = True
             Return rpt
 
         Catch ex As Exception
