@@ -27,9 +27,7 @@ Public Class Test
             objListPrint.ToStoreCode = 1
             objListPrint.TerminalNumber = 1
             objListPrint.StoreCode = 2
-            Dim ReportSource As Object
-            ReportSource = objListPrint.CreatePrint
-            rptViewer.Report = CType(ReportSource, XtraReport)
+            rptViewer.Report = CType(objListPrint.CreatePrint, XtraReport)
 
             Dim objInvoicePrint As Fennoren.Shopaid.Interfaces.IInvoicePrint = InvoiceFormatFactory.PlugFormat("BellalorGRN")
 
@@ -64,11 +62,9 @@ Public Class Test
 
 
                 ErrChk = "7"
-                Dim ReportSource1 As Object
-                ReportSource1 = .CreatePrint
                 ' This replaces the transfer-order copy assigned above, so only the goods-receipt
                 ' print is shown unless an earlier step throws first.
-                rptViewer.Report = CType(ReportSource1, XtraReport)
+                rptViewer.Report = CType(.CreatePrint, XtraReport)
 
             End With
         Catch ex As Exception
